@@ -15,10 +15,9 @@ Partial Public Class frmFKHZB
 
     ''' <summary>
     ''' Refreshes all seven tables for the range DateTimePicker1.Value to DateTimePicker2.Value,
-    ''' then calls the six follow-up routines. Both dates are read at call time, so changing
-    ''' DateTimePicker1 alone does not change the loaded data until this handler runs again.
+    ''' then calls the six follow-up routines, when the end date changes. Both dates are read at call time.
     ''' </summary>
-    Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
         ' This fill runs before On Error Resume Next is in force. If it throws, the exception
         ' leaves the handler, and none of the grouped tables or follow-up routines run.
         Me.FKDTableAdapter1.FillBySJJY(Me.DrabeDexDataSet4.FKD, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
@@ -160,7 +159,7 @@ Partial Public Class frmFKHZB
     ''' Same parity rule. Every cell in a row shares the same RowIndex, so a whole row gets one
     ''' colour.
     ''' </summary>
-    Private Sub FKDDataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FKDDataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles FKDDataGridView1.CellFormatting
         ' repetition of odd/even code
 
         If e.RowIndex Mod 2 = 0 Then
@@ -202,7 +201,7 @@ Partial Public Class frmFKHZB
     ''' Same rule. Mod 2 only yields 0 or 1 for the non-negative indexes of data rows, so exactly
     ''' one branch applies to each row.
     ''' </summary>
-    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
         ' repetition of odd/even code
 
         If e.RowIndex Mod 2 = 0 Then
@@ -244,7 +243,7 @@ Partial Public Class frmFKHZB
     ''' Same rule. Editing it here means the other copies must be changed as well for the grids to
     ''' stay consistent.
     ''' </summary>
-    Private Sub DataGridView2_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView2_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView2.CellFormatting
         ' repetition of odd/even code
 
         If e.RowIndex Mod 2 = 0 Then
@@ -284,7 +283,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Same rule. The Else branch covers every odd index, so there is no third colour.
     ''' </summary>
-    Private Sub DataGridView3_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView3_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView3.CellFormatting
         ' repetition of odd/even code
 
         If e.RowIndex Mod 2 = 0 Then
@@ -326,7 +325,7 @@ Partial Public Class frmFKHZB
     ''' Same rule. Setting e.CellStyle affects only how this cell is displayed, not the grid's
     ''' DefaultCellStyle.
     ''' </summary>
-    Private Sub DataGridView4_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView4_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView4.CellFormatting
         ' repetition of odd/even code
 
         If e.RowIndex Mod 2 = 0 Then
@@ -366,7 +365,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Same rule. Row 6 gets AntiqueWhite and row 7 PowderBlue.
     ''' </summary>
-    Private Sub DataGridView5_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView5_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView5.CellFormatting
         ' repetition of odd/even code
 
         If e.RowIndex Mod 2 = 0 Then

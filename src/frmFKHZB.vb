@@ -59,7 +59,7 @@ Partial Public Class frmFKHZB
     ''' values, so the pickers must be set before them. The later fills target the same tables as
     ''' the first block, so the first block's rows do not survive to the end of Load.
     ''' </summary>
-    Private Sub frmFKHZB_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmFKHZB_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' These plain fills run before On Error Resume Next is reached, so a failure here raises
         ' out of Load instead of being skipped.
         Me.FKDTableAdapter1.Fill(Me.DrabeDexDataSet4.FKD)
@@ -235,7 +235,7 @@ Partial Public Class frmFKHZB
         Next
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2.Click
         Close()
     End Sub
 
@@ -248,7 +248,7 @@ Partial Public Class frmFKHZB
     ''' typing a name runs one query per keystroke with the partial text. With no error handler
     ''' here, a failing query raises to the caller.
     ''' </summary>
-    Private Sub ToolStripComboBox8_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox8_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox8.TextChanged
         If ToolStripComboBox8.Text = "显示全部" Then
             Me.FKDTableAdapter.FillByGYS(Me.DrabeDexDataSet9.FKD, DateTimePicker1.Value, DateTimePicker2.Value)
             FKDTableAdapter.Connection.Close()
@@ -262,7 +262,7 @@ Partial Public Class frmFKHZB
     ''' Re-runs the six filtered fills with the current range and filters. Unlike Load and the date
     ''' handler, it leaves DrabeDexDataSet4.FKD untouched and does not call the TB routines.
     ''' </summary>
-    Private Sub ToolStripButton5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton5.Click
         ' Set before the first fill, so every fill in this routine is covered. One failing query
         ' does not stop the others.
         On Error Resume Next
@@ -320,7 +320,7 @@ Partial Public Class frmFKHZB
     ''' Refreshes only FKD1 for the payment-method filter, with the same per-keystroke behaviour as
     ''' the supplier combo.
     ''' </summary>
-    Private Sub ToolStripComboBox9_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox9_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox9.TextChanged
         If ToolStripComboBox9.Text = "显示全部" Then
             Me.FKD1TableAdapter.FillByFKFS(Me.DrabeDexDataSet9.FKD1, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD1TableAdapter.Connection.Close()
@@ -337,7 +337,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Refreshes only FKD2 when the account filter text changes.
     ''' </summary>
-    Private Sub ToolStripComboBox5_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox5_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox5.TextChanged
         If ToolStripComboBox5.Text = "显示全部" Then
             Me.FKD2TableAdapter.FillByZH(Me.DrabeDexDataSet9.FKD2, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD2TableAdapter.Connection.Close()
@@ -356,7 +356,7 @@ Partial Public Class frmFKHZB
     ''' Refreshes only FKD5. Because nothing here populates this combo, its text comes from whatever
     ''' is typed or set on it.
     ''' </summary>
-    Private Sub ToolStripComboBox2_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox2.TextChanged
         If ToolStripComboBox2.Text = "显示全部" Then
             Me.FKD5TableAdapter.FillBySTATUS(Me.DrabeDexDataSet9.FKD5, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD5TableAdapter.Connection.Close()
@@ -373,7 +373,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Refreshes only FKD3 when the handler filter changes.
     ''' </summary>
-    Private Sub ToolStripComboBox3_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox3.TextChanged
         If ToolStripComboBox3.Text = "显示全部" Then
             Me.FKD3TableAdapter.FillByJBR(Me.DrabeDexDataSet9.FKD3, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD3TableAdapter.Connection.Close()
@@ -390,7 +390,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Refreshes only FKD4 when the department combo's text changes.
     ''' </summary>
-    Private Sub ToolStripLabel11_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripLabel11_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripLabel11.TextChanged
         If ToolStripLabel11.Text = "显示全部" Then
             Me.FKD4TableAdapter.FillByBM(Me.DrabeDexDataSet9.FKD4, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
@@ -409,7 +409,7 @@ Partial Public Class frmFKHZB
     ''' PowderBlue. Header cells arrive with RowIndex -1, and -1 Mod 2 is -1 in Visual Basic, so
     ''' they take the PowderBlue branch.
     ''' </summary>
-    Private Sub FKDDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FKDDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles FKDDataGridView.CellFormatting
 
         ' Parity is based on the displayed row index, not on any data value. After sorting or
         ' filtering, the stripes stay in place while the records move under them.
@@ -427,7 +427,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Same alternating scheme for the FKD1 grid, so all six grids stripe identically.
     ''' </summary>
-    Private Sub FKD1DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FKD1DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles FKD1DataGridView.CellFormatting
 
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
@@ -443,7 +443,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Same alternating scheme for the FKD2 grid.
     ''' </summary>
-    Private Sub FKD2DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FKD2DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles FKD2DataGridView.CellFormatting
 
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
@@ -459,7 +459,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Same alternating scheme for the FKD5 grid.
     ''' </summary>
-    Private Sub FKD5DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FKD5DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles FKD5DataGridView.CellFormatting
 
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
@@ -475,7 +475,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Same alternating scheme for the FKD3 grid.
     ''' </summary>
-    Private Sub FKD3DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FKD3DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles FKD3DataGridView.CellFormatting
 
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
@@ -491,7 +491,7 @@ Partial Public Class frmFKHZB
     ''' <summary>
     ''' Same alternating scheme for the FKD4 grid.
     ''' </summary>
-    Private Sub FKD4DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FKD4DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles FKD4DataGridView.CellFormatting
 
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
@@ -502,10 +502,9 @@ Partial Public Class frmFKHZB
 
     ''' <summary>
     ''' Reacts to a new start date by repeating Load's second half: the range-only fill, the six
-    ''' filtered fills, then the TB routines. Only DateTimePicker1 is handled here, so a change to
-    ''' the end date alone triggers none of these queries.
+    ''' filtered fills, then the TB routines. A new end date does the same in DateTimePicker2_ValueChanged.
     ''' </summary>
-    Private Sub DateTimePicker1_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub DateTimePicker1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         ' This fill runs before On Error Resume Next, so its failure raises out of the handler and
         ' skips everything below.
         FKDTableAdapter1.FillBySJJY(DrabeDexDataSet4.FKD, DateTimePicker1.Value, DateTimePicker2.Value)
@@ -564,6 +563,47 @@ Partial Public Class frmFKHZB
         ZHTB()
         JBRTB()
         BMTB()
+    End Sub
+
+    ''' <summary>
+    ''' Each chart routine binds its page's series "单据数量" as columns, the grouping field as X and
+    ''' FKDID as Y, from that page's binding source.
+    ''' </summary>
+    Public Sub GYSTB()
+        Chart1.Series("单据数量").ChartType = SeriesChartType.Column
+        Chart1.Series("单据数量").XValueMember = "GYS"
+        Chart1.Series("单据数量").YValueMembers = "FKDID"
+        Chart1.Series("单据数量").Points.DataBindXY(FKDBindingSource, "GYS", FKDBindingSource, "FKDID")
+    End Sub
+    Public Sub FKFSTB()
+        Chart2.Series("单据数量").ChartType = SeriesChartType.Column
+        Chart2.Series("单据数量").XValueMember = "FKFS"
+        Chart2.Series("单据数量").YValueMembers = "FKDID"
+        Chart2.Series("单据数量").Points.DataBindXY(FKD1BindingSource, "FKFS", FKD1BindingSource, "FKDID")
+    End Sub
+    Public Sub ZHTB()
+        Chart3.Series("单据数量").ChartType = SeriesChartType.Column
+        Chart3.Series("单据数量").XValueMember = "ZH"
+        Chart3.Series("单据数量").YValueMembers = "FKDID"
+        Chart3.Series("单据数量").Points.DataBindXY(FKD2BindingSource, "ZH", FKD2BindingSource, "FKDID")
+    End Sub
+    Public Sub ZTTB()
+        Chart4.Series("单据数量").ChartType = SeriesChartType.Column
+        Chart4.Series("单据数量").XValueMember = "STATUS"
+        Chart4.Series("单据数量").YValueMembers = "FKDID"
+        Chart4.Series("单据数量").Points.DataBindXY(FKD5BindingSource, "STATUS", FKD5BindingSource, "FKDID")
+    End Sub
+    Public Sub JBRTB()
+        Chart5.Series("单据数量").ChartType = SeriesChartType.Column
+        Chart5.Series("单据数量").XValueMember = "JBR"
+        Chart5.Series("单据数量").YValueMembers = "FKDID"
+        Chart5.Series("单据数量").Points.DataBindXY(FKD3BindingSource, "JBR", FKD3BindingSource, "FKDID")
+    End Sub
+    Public Sub BMTB()
+        Chart6.Series("单据数量").ChartType = SeriesChartType.Column
+        Chart6.Series("单据数量").XValueMember = "BM"
+        Chart6.Series("单据数量").YValueMembers = "FKDID"
+        Chart6.Series("单据数量").Points.DataBindXY(FKD4BindingSource, "BM", FKD4BindingSource, "FKDID")
     End Sub
 
 End Class

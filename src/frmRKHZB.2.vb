@@ -50,7 +50,7 @@ Partial Public Class frmRKHZB
     Friend WithEvents RKDTableAdapter1 As drabeDex.drabeDexDataSet3TableAdapters.RKDTableAdapter
 
     '经办人分类汇总
-    Private Sub ToolStripComboBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripComboBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox3.TextChanged
         ' Exact string match: only the literal "显示全部" loads every row in the date range; any other
         ' text, including an empty string, becomes the handler filter value.
         If ToolStripComboBox3.Text = "显示全部" Then
@@ -67,7 +67,7 @@ Partial Public Class frmRKHZB
     End Sub
 
     '部门分类汇总
-    Private Sub ToolStripLabel11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripLabel11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel11.TextChanged
         ' Same rule as the handler filter: only the literal "显示全部" skips filtering, and only RKD4
         ' is reloaded.
         If ToolStripLabel11.Text = "显示全部" Then
@@ -81,7 +81,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub RKDDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub RKDDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKDDataGridView.CellFormatting
         ' Striping by RowIndex parity: rows 0, 2 and 4 get AntiqueWhite, rows 1 and 3 PowderBlue.
         ' The colour follows the row's current index, so stripes stay alternating after sorting.
         ' If a header cell arrives with RowIndex -1, VB gives -1 Mod 2 = -1, so it takes the Else
@@ -97,7 +97,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub RKD2DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub RKD2DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKD2DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -109,7 +109,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub RKD1DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub RKD1DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKD1DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -121,7 +121,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub RKD5DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub RKD5DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKD5DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -133,7 +133,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub RKD3DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub RKD3DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKD3DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -145,7 +145,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub RKD4DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub RKD4DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKD4DataGridView.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -154,7 +154,7 @@ Partial Public Class frmRKHZB
     End Sub
 
     '日期1显示更新
-    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         ' Date-less fills for all six tables run first. Each table is then filled again below with
         ' the date range and its current filter.
         Me.RKD4TableAdapter.Fill(Me.DrabeDexDataSet10.RKD4)
@@ -209,7 +209,7 @@ Partial Public Class frmRKHZB
     End Sub
 
     '日期2更新显示
-    Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
 
 
         ' Same sequence as DateTimePicker1_ValueChanged. Keep both handlers in step, since a
@@ -316,7 +316,7 @@ Partial Public Class frmRKHZB
         End If
     End Sub
 
-    Private Sub RKDDataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub RKDDataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RKDDataGridView1.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -394,7 +394,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub DataGridView3_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView3_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView3.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -406,7 +406,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub DataGridView2_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView2_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView2.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else
@@ -418,7 +418,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
         If e.RowIndex Mod 2 = 0 Then
             e.CellStyle.BackColor = Color.AntiqueWhite
         Else

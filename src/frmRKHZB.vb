@@ -74,7 +74,7 @@ Partial Public Class frmRKHZB
         Chart5.Series("单据数量").YValueMembers = "RKDID"
         Chart5.Series("单据数量").Points.DataBindXY(RKD4BindingSource, "BM", RKD4BindingSource, "RKDID")
     End Sub
-    Private Sub frmRKHZB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmRKHZB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These unfiltered fills run before the date pickers are set; the branches below refill
         ' the same tables with the date range before any chart is bound.
         Me.RKD4TableAdapter.Fill(Me.DrabeDexDataSet10.RKD4)
@@ -211,7 +211,7 @@ Partial Public Class frmRKHZB
     ''' TextChanged fires on every change, including each typed character, so every keystroke runs a
     ''' query and partial text is sent as a filter.
     ''' </summary>
-    Private Sub ToolStripComboBox7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripComboBox7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox7.TextChanged
 
         If ToolStripComboBox7.Text = "显示全部" Then
             Me.RKDTableAdapter.FillByLX(Me.DrabeDexDataSet10.RKD, DateTimePicker1.Value, DateTimePicker2.Value)
@@ -221,7 +221,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Me.Close()
     End Sub
 
@@ -229,7 +229,7 @@ Partial Public Class frmRKHZB
     ''' This re-queries all six groupings with the current filters and date range, using the same
     ''' branching as the load.
     ''' </summary>
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If ToolStripComboBox7.Text = "显示全部" Then
             Me.RKDTableAdapter.FillByLX(Me.DrabeDexDataSet10.RKD, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -269,7 +269,7 @@ Partial Public Class frmRKHZB
     ''' <summary>
     ''' Like the type box, this refills only the supplier table and reuses the current date range.
     ''' </summary>
-    Private Sub ToolStripComboBox8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripComboBox8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox8.TextChanged
         If ToolStripComboBox8.Text = "显示全部" Then
             Me.RKD2TableAdapter.FillByGYS(Me.DrabeDexDataSet10.RKD2, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -281,7 +281,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub ToolStripComboBox9_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripComboBox9_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox9.TextChanged
         If ToolStripComboBox9.Text = "显示全部" Then
             Me.RKD1TableAdapter.FillByCK(Me.DrabeDexDataSet10.RKD1, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
@@ -293,7 +293,7 @@ Partial Public Class frmRKHZB
 
     End Sub
 
-    Private Sub ToolStripComboBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripComboBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox2.TextChanged
         If ToolStripComboBox2.Text = "显示全部" Then
             Me.RKD5TableAdapter.FillBySTATUS(Me.DrabeDexDataSet10.RKD5, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
