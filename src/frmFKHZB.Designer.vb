@@ -112,151 +112,133 @@ Partial Class frmFKHZB
         '
         Me.TabControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage6})
         Me.TabControl1.Location = New System.Drawing.Point(0, 58)
-        Me.TabControl1.Size = New System.Drawing.Size(1000, 622)
+        Me.TabControl1.Size = New System.Drawing.Size(1180, 642)
         Me.TabControl1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
         '
         'TabPage1: by supplier (GYS)
         '
-        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.FKDDataGridView, Me.Chart1, Me.FKDDataGridView1})
+        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart1, Me.FKDDataGridView, Me.FKDDataGridView1})
         Me.TabPage1.Text = "供应商"
         Me.FKDBindingSource.DataSource = Me.DrabeDexDataSet9
         Me.FKDBindingSource.DataMember = "FKD"
         Me.FKDDataGridView.DataSource = Me.FKDBindingSource
         Me.FKDDataGridView.AllowUserToAddRows = False
         Me.FKDDataGridView.ReadOnly = True
-        Me.FKDDataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.FKDDataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.FKDDataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.FKDDataGridView.Width = 330
         Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart1.Location = New System.Drawing.Point(336, 3)
-        Me.Chart1.Size = New System.Drawing.Size(650, 260)
-        Me.Chart1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FKDDataGridView1.DataSource = Me.DrabeDexDataSet4
         Me.FKDDataGridView1.DataMember = "FKD"
         Me.FKDDataGridView1.AllowUserToAddRows = False
         Me.FKDDataGridView1.ReadOnly = True
-        Me.FKDDataGridView1.Location = New System.Drawing.Point(3, 266)
-        Me.FKDDataGridView1.Size = New System.Drawing.Size(983, 324)
-        Me.FKDDataGridView1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.FKDDataGridView1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.FKDDataGridView1.Height = 340
         '
         'TabPage2: by payment method (FKFS)
         '
-        Me.TabPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.FKD1DataGridView, Me.Chart2, Me.DataGridView1})
+        Me.TabPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart2, Me.FKD1DataGridView, Me.DataGridView1})
         Me.TabPage2.Text = "付款方式"
         Me.FKD1BindingSource.DataSource = Me.DrabeDexDataSet9
         Me.FKD1BindingSource.DataMember = "FKD1"
         Me.FKD1DataGridView.DataSource = Me.FKD1BindingSource
         Me.FKD1DataGridView.AllowUserToAddRows = False
         Me.FKD1DataGridView.ReadOnly = True
-        Me.FKD1DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.FKD1DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.FKD1DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.FKD1DataGridView.Width = 330
         Me.Chart2.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart2.Location = New System.Drawing.Point(336, 3)
-        Me.Chart2.Size = New System.Drawing.Size(650, 260)
-        Me.Chart2.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.DataSource = Me.DrabeDexDataSet4
         Me.DataGridView1.DataMember = "FKD"
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
-        Me.DataGridView1.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView1.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView1.Height = 340
         '
         'TabPage3: by account (ZH)
         '
-        Me.TabPage3.Controls.AddRange(New System.Windows.Forms.Control() {Me.FKD2DataGridView, Me.Chart3, Me.DataGridView2})
+        Me.TabPage3.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart3, Me.FKD2DataGridView, Me.DataGridView2})
         Me.TabPage3.Text = "账户"
         Me.FKD2BindingSource.DataSource = Me.DrabeDexDataSet9
         Me.FKD2BindingSource.DataMember = "FKD2"
         Me.FKD2DataGridView.DataSource = Me.FKD2BindingSource
         Me.FKD2DataGridView.AllowUserToAddRows = False
         Me.FKD2DataGridView.ReadOnly = True
-        Me.FKD2DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.FKD2DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.FKD2DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.FKD2DataGridView.Width = 330
         Me.Chart3.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart3.Location = New System.Drawing.Point(336, 3)
-        Me.Chart3.Size = New System.Drawing.Size(650, 260)
-        Me.Chart3.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView2.DataSource = Me.DrabeDexDataSet4
         Me.DataGridView2.DataMember = "FKD"
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ReadOnly = True
-        Me.DataGridView2.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView2.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView2.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView2.Height = 340
         '
         'TabPage4: by status (STATUS)
         '
-        Me.TabPage4.Controls.AddRange(New System.Windows.Forms.Control() {Me.FKD5DataGridView, Me.Chart4, Me.DataGridView3})
+        Me.TabPage4.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart4, Me.FKD5DataGridView, Me.DataGridView3})
         Me.TabPage4.Text = "状态"
         Me.FKD5BindingSource.DataSource = Me.DrabeDexDataSet9
         Me.FKD5BindingSource.DataMember = "FKD5"
         Me.FKD5DataGridView.DataSource = Me.FKD5BindingSource
         Me.FKD5DataGridView.AllowUserToAddRows = False
         Me.FKD5DataGridView.ReadOnly = True
-        Me.FKD5DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.FKD5DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.FKD5DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.FKD5DataGridView.Width = 330
         Me.Chart4.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart4.Location = New System.Drawing.Point(336, 3)
-        Me.Chart4.Size = New System.Drawing.Size(650, 260)
-        Me.Chart4.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView3.DataSource = Me.DrabeDexDataSet4
         Me.DataGridView3.DataMember = "FKD"
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ReadOnly = True
-        Me.DataGridView3.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView3.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView3.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView3.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView3.Height = 340
         '
         'TabPage5: by handler (JBR)
         '
-        Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.FKD3DataGridView, Me.Chart5, Me.DataGridView4})
+        Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart5, Me.FKD3DataGridView, Me.DataGridView4})
         Me.TabPage5.Text = "经办人"
         Me.FKD3BindingSource.DataSource = Me.DrabeDexDataSet9
         Me.FKD3BindingSource.DataMember = "FKD3"
         Me.FKD3DataGridView.DataSource = Me.FKD3BindingSource
         Me.FKD3DataGridView.AllowUserToAddRows = False
         Me.FKD3DataGridView.ReadOnly = True
-        Me.FKD3DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.FKD3DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.FKD3DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.FKD3DataGridView.Width = 330
         Me.Chart5.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart5.Location = New System.Drawing.Point(336, 3)
-        Me.Chart5.Size = New System.Drawing.Size(650, 260)
-        Me.Chart5.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView4.DataSource = Me.DrabeDexDataSet4
         Me.DataGridView4.DataMember = "FKD"
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.ReadOnly = True
-        Me.DataGridView4.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView4.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView4.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView4.Height = 340
         '
         'TabPage6: by department (BM)
         '
-        Me.TabPage6.Controls.AddRange(New System.Windows.Forms.Control() {Me.FKD4DataGridView, Me.Chart6, Me.DataGridView5})
+        Me.TabPage6.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart6, Me.FKD4DataGridView, Me.DataGridView5})
         Me.TabPage6.Text = "部门"
         Me.FKD4BindingSource.DataSource = Me.DrabeDexDataSet9
         Me.FKD4BindingSource.DataMember = "FKD4"
         Me.FKD4DataGridView.DataSource = Me.FKD4BindingSource
         Me.FKD4DataGridView.AllowUserToAddRows = False
         Me.FKD4DataGridView.ReadOnly = True
-        Me.FKD4DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.FKD4DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.FKD4DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.FKD4DataGridView.Width = 330
         Me.Chart6.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart6.Location = New System.Drawing.Point(336, 3)
-        Me.Chart6.Size = New System.Drawing.Size(650, 260)
-        Me.Chart6.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart6.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView5.DataSource = Me.DrabeDexDataSet4
         Me.DataGridView5.DataMember = "FKD"
         Me.DataGridView5.AllowUserToAddRows = False
         Me.DataGridView5.ReadOnly = True
-        Me.DataGridView5.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView5.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView5.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView5.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView5.Height = 340
         '
         'frmFKHZB
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.ClientSize = New System.Drawing.Size(1180, 700)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabControl1, Me.DateTimePicker2, Me.DateTimePicker1, Me.ToolStrip1})
         Me.Text = "付款汇总表"
         Me.ToolStrip1.ResumeLayout(False)

@@ -112,151 +112,133 @@ Partial Class frmRKHZB
         '
         Me.TabControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage6})
         Me.TabControl1.Location = New System.Drawing.Point(0, 58)
-        Me.TabControl1.Size = New System.Drawing.Size(1000, 622)
+        Me.TabControl1.Size = New System.Drawing.Size(1180, 642)
         Me.TabControl1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
         '
         'TabPage1: by type (LX)
         '
-        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.RKDDataGridView, Me.Chart11, Me.RKDDataGridView1})
+        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart11, Me.RKDDataGridView, Me.RKDDataGridView1})
         Me.TabPage1.Text = "类型"
         Me.RKDBindingSource.DataSource = Me.DrabeDexDataSet10
         Me.RKDBindingSource.DataMember = "RKD"
         Me.RKDDataGridView.DataSource = Me.RKDBindingSource
         Me.RKDDataGridView.AllowUserToAddRows = False
         Me.RKDDataGridView.ReadOnly = True
-        Me.RKDDataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.RKDDataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.RKDDataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.RKDDataGridView.Width = 330
         Me.Chart11.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart11.Location = New System.Drawing.Point(336, 3)
-        Me.Chart11.Size = New System.Drawing.Size(650, 260)
-        Me.Chart11.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart11.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RKDDataGridView1.DataSource = Me.DrabeDexDataSet3
         Me.RKDDataGridView1.DataMember = "RKD"
         Me.RKDDataGridView1.AllowUserToAddRows = False
         Me.RKDDataGridView1.ReadOnly = True
-        Me.RKDDataGridView1.Location = New System.Drawing.Point(3, 266)
-        Me.RKDDataGridView1.Size = New System.Drawing.Size(983, 324)
-        Me.RKDDataGridView1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.RKDDataGridView1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RKDDataGridView1.Height = 340
         '
         'TabPage2: by supplier (GYS)
         '
-        Me.TabPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.RKD2DataGridView, Me.Chart1, Me.DataGridView1})
+        Me.TabPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart1, Me.RKD2DataGridView, Me.DataGridView1})
         Me.TabPage2.Text = "供应商"
         Me.RKD2BindingSource.DataSource = Me.DrabeDexDataSet10
         Me.RKD2BindingSource.DataMember = "RKD2"
         Me.RKD2DataGridView.DataSource = Me.RKD2BindingSource
         Me.RKD2DataGridView.AllowUserToAddRows = False
         Me.RKD2DataGridView.ReadOnly = True
-        Me.RKD2DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.RKD2DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.RKD2DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.RKD2DataGridView.Width = 330
         Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart1.Location = New System.Drawing.Point(336, 3)
-        Me.Chart1.Size = New System.Drawing.Size(650, 260)
-        Me.Chart1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.DataSource = Me.DrabeDexDataSet3
         Me.DataGridView1.DataMember = "RKD"
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
-        Me.DataGridView1.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView1.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView1.Height = 340
         '
         'TabPage3: by warehouse (CK)
         '
-        Me.TabPage3.Controls.AddRange(New System.Windows.Forms.Control() {Me.RKD1DataGridView, Me.Chart2, Me.DataGridView2})
+        Me.TabPage3.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart2, Me.RKD1DataGridView, Me.DataGridView2})
         Me.TabPage3.Text = "仓库"
         Me.RKD1BindingSource.DataSource = Me.DrabeDexDataSet10
         Me.RKD1BindingSource.DataMember = "RKD1"
         Me.RKD1DataGridView.DataSource = Me.RKD1BindingSource
         Me.RKD1DataGridView.AllowUserToAddRows = False
         Me.RKD1DataGridView.ReadOnly = True
-        Me.RKD1DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.RKD1DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.RKD1DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.RKD1DataGridView.Width = 330
         Me.Chart2.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart2.Location = New System.Drawing.Point(336, 3)
-        Me.Chart2.Size = New System.Drawing.Size(650, 260)
-        Me.Chart2.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView2.DataSource = Me.DrabeDexDataSet3
         Me.DataGridView2.DataMember = "RKD"
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ReadOnly = True
-        Me.DataGridView2.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView2.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView2.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView2.Height = 340
         '
         'TabPage4: by status (STATUS)
         '
-        Me.TabPage4.Controls.AddRange(New System.Windows.Forms.Control() {Me.RKD5DataGridView, Me.Chart3, Me.DataGridView3})
+        Me.TabPage4.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart3, Me.RKD5DataGridView, Me.DataGridView3})
         Me.TabPage4.Text = "状态"
         Me.RKD5BindingSource.DataSource = Me.DrabeDexDataSet10
         Me.RKD5BindingSource.DataMember = "RKD5"
         Me.RKD5DataGridView.DataSource = Me.RKD5BindingSource
         Me.RKD5DataGridView.AllowUserToAddRows = False
         Me.RKD5DataGridView.ReadOnly = True
-        Me.RKD5DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.RKD5DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.RKD5DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.RKD5DataGridView.Width = 330
         Me.Chart3.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart3.Location = New System.Drawing.Point(336, 3)
-        Me.Chart3.Size = New System.Drawing.Size(650, 260)
-        Me.Chart3.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView3.DataSource = Me.DrabeDexDataSet3
         Me.DataGridView3.DataMember = "RKD"
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ReadOnly = True
-        Me.DataGridView3.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView3.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView3.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView3.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView3.Height = 340
         '
         'TabPage5: by handler (JBR)
         '
-        Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.RKD3DataGridView, Me.Chart4, Me.DataGridView4})
+        Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart4, Me.RKD3DataGridView, Me.DataGridView4})
         Me.TabPage5.Text = "经办人"
         Me.RKD3BindingSource.DataSource = Me.DrabeDexDataSet10
         Me.RKD3BindingSource.DataMember = "RKD3"
         Me.RKD3DataGridView.DataSource = Me.RKD3BindingSource
         Me.RKD3DataGridView.AllowUserToAddRows = False
         Me.RKD3DataGridView.ReadOnly = True
-        Me.RKD3DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.RKD3DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.RKD3DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.RKD3DataGridView.Width = 330
         Me.Chart4.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart4.Location = New System.Drawing.Point(336, 3)
-        Me.Chart4.Size = New System.Drawing.Size(650, 260)
-        Me.Chart4.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView4.DataSource = Me.DrabeDexDataSet3
         Me.DataGridView4.DataMember = "RKD"
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.ReadOnly = True
-        Me.DataGridView4.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView4.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView4.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView4.Height = 340
         '
         'TabPage6: by department (BM)
         '
-        Me.TabPage6.Controls.AddRange(New System.Windows.Forms.Control() {Me.RKD4DataGridView, Me.Chart5, Me.DataGridView5})
+        Me.TabPage6.Controls.AddRange(New System.Windows.Forms.Control() {Me.Chart5, Me.RKD4DataGridView, Me.DataGridView5})
         Me.TabPage6.Text = "部门"
         Me.RKD4BindingSource.DataSource = Me.DrabeDexDataSet10
         Me.RKD4BindingSource.DataMember = "RKD4"
         Me.RKD4DataGridView.DataSource = Me.RKD4BindingSource
         Me.RKD4DataGridView.AllowUserToAddRows = False
         Me.RKD4DataGridView.ReadOnly = True
-        Me.RKD4DataGridView.Location = New System.Drawing.Point(3, 3)
-        Me.RKD4DataGridView.Size = New System.Drawing.Size(330, 260)
+        Me.RKD4DataGridView.Dock = System.Windows.Forms.DockStyle.Left
+        Me.RKD4DataGridView.Width = 330
         Me.Chart5.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series With {.Name = "单据数量"})
-        Me.Chart5.Location = New System.Drawing.Point(336, 3)
-        Me.Chart5.Size = New System.Drawing.Size(650, 260)
-        Me.Chart5.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Chart5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView5.DataSource = Me.DrabeDexDataSet3
         Me.DataGridView5.DataMember = "RKD"
         Me.DataGridView5.AllowUserToAddRows = False
         Me.DataGridView5.ReadOnly = True
-        Me.DataGridView5.Location = New System.Drawing.Point(3, 266)
-        Me.DataGridView5.Size = New System.Drawing.Size(983, 324)
-        Me.DataGridView5.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView5.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DataGridView5.Height = 340
         '
         'frmRKHZB
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.ClientSize = New System.Drawing.Size(1180, 700)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabControl1, Me.DateTimePicker2, Me.DateTimePicker1, Me.ToolStrip1})
         Me.Text = "入库汇总表"
         Me.ToolStrip1.ResumeLayout(False)
