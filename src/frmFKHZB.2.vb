@@ -15,7 +15,7 @@ Partial Public Class frmFKHZB
 
     ''' <summary>
     ''' Refreshes all seven tables for the range DateTimePicker1.Value to DateTimePicker2.Value,
-    ''' then calls the six follow-up routines, when the end date changes. Both dates are read at call time.
+    ''' then calls the six follow-up routines. It runs when the end date changes; both dates are read at call time.
     ''' </summary>
     Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
         ' This fill runs before On Error Resume Next is in force. If it throws, the exception
