@@ -10,7 +10,7 @@ id postgres >/dev/null 2>&1 || useradd --system --home-dir /var/lib/postgresql p
 mkdir -p "$data" "$run"
 chown postgres "$data" "$run"
 chmod 700 "$data"
-[ -f "$data/PG_VERSION" ] || su postgres -c "$bin/initdb -D $data -U postgres -A trust -E UTF8" >/dev/null
+[ -f "$data/PG_VERSION" ] || su postgres -c "$bin/initdb -D $data -U postgres -A trust -E UTF8 --no-locale" >/dev/null
 su postgres -c "$bin/pg_ctl -D $data status" >/dev/null ||
     su postgres -c "$bin/pg_ctl -D $data -l $data/log -w -o '-p 55432 -k $run -c listen_addresses=127.0.0.1' start" >/dev/null
 psql="psql -h 127.0.0.1 -p 55432 -U postgres -v ON_ERROR_STOP=1 -q"
