@@ -5,7 +5,10 @@ Imports Npgsql
 ''' fill that clears the table before it fills it, so that a repeated fill never adds rows twice.
 ''' </summary>
 Public MustInherit Class drabeDexTableAdapter
-    Public Property Connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("drabeDexConnectionString").ConnectionString)
+    ''' <summary>The one connection string setting, which every reader of the database uses.</summary>
+    Friend Shared ReadOnly Property ConnectionString As String = ConfigurationManager.ConnectionStrings("drabeDexConnectionString").ConnectionString
+
+    Public Property Connection As New NpgsqlConnection(ConnectionString)
 
     ''' <summary>Runs sql with its parameters named @p0, @p1, ... in the order of values.</summary>
     Protected Sub FillWith(ByVal table As DataTable, ByVal sql As String, ByVal ParamArray values() As Object)

@@ -32,7 +32,7 @@ Public Class eCommDBCall
     ''' <summary>One item a row of sql, made by item.</summary>
     Private Function Show(ByVal sql As String, ByVal item As Func(Of IDataRecord, Object)) As Collection
         Dim col As New Collection
-        Using connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("drabeDexConnectionString").ConnectionString)
+        Using connection As New NpgsqlConnection(drabeDexTableAdapter.ConnectionString)
             connection.Open()
             Using reader = New NpgsqlCommand(sql, connection).ExecuteReader()
                 While reader.Read()

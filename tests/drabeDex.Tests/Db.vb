@@ -1,4 +1,3 @@
-Imports System.Configuration
 Imports System.Reflection
 Imports Npgsql
 
@@ -10,7 +9,7 @@ Module Db
     Public ReadOnly First As Date = New Date(Today.Year, Today.Month, 1)
 
     Public Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("drabeDexConnectionString").ConnectionString)
+        Using connection As New NpgsqlConnection(drabeDexTableAdapter.ConnectionString)
             Dim command As New NpgsqlCommand(sql, connection)
             For i = 0 To values.Length - 1
                 command.Parameters.AddWithValue("p" & i, values(i))
@@ -78,6 +77,22 @@ Module Db
     Public Function Items(ByVal combo As ToolStripComboBox) As String
         Return String.Join(",", combo.Items.Cast(Of Object))
     End Function
+
+    ''' <summary>
+    ''' Sets each combo to a value, which leaves only that value's count in its own table and every other table
+    ''' as it was, then back to 显示全部, which shows every table as at first.
+    ''' </summary>
+    Public Sub AssertEachComboFiltersItsOwnTable(ByVal dataSet As DataSet, ByVal combos As IEnumerable(Of Tuple(Of ToolStripComboBox, DataTable, String, Integer)))
+        Dim all = Snapshot(dataSet)
+        For Each combo In combos
+            Dim expected = CType(all.Clone(), String())
+            expected(dataSet.Tables.IndexOf(combo.Item2)) = combo.Item3 & "=" & combo.Item4
+            combo.Item1.Text = combo.Item3
+            Assert.Equal(expected, Snapshot(dataSet))
+            combo.Item1.Text = "显示全部"
+            Assert.Equal(all, Snapshot(dataSet))
+        Next
+    End Sub
 
     ''' <summary>Each chart shows its table, and each summary grid its rows.</summary>
     Public Sub AssertPages(ByVal pages As IEnumerable(Of Tuple(Of DataGridView, System.Windows.Forms.DataVisualization.Charting.Chart, DataTable)))

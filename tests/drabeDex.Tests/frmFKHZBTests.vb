@@ -39,17 +39,9 @@ Public Class frmFKHZBTests
         Using f As New frmFKHZB
             f.Show()
             Dim ds = f.DrabeDexDataSet9
-            Dim all = Snapshot(ds)
-            For Each combo In {Tuple.Create(f.ToolStripComboBox8, ds.FKD, "华北钢材", 2), Tuple.Create(f.ToolStripComboBox9, ds.FKD1, "现金", 1),
-                                Tuple.Create(f.ToolStripComboBox5, ds.FKD2, "建行一般户", 1), Tuple.Create(f.ToolStripComboBox3, ds.FKD3, "张三", 2),
-                                Tuple.Create(f.ToolStripLabel11, ds.FKD4, "财务部", 1), Tuple.Create(f.ToolStripComboBox2, ds.FKD5, "未审核", 1)}
-                Dim expected = CType(all.Clone(), String())
-                expected(ds.Tables.IndexOf(combo.Item2)) = combo.Item3 & "=" & combo.Item4
-                combo.Item1.Text = combo.Item3
-                Assert.Equal(expected, Snapshot(ds))
-                combo.Item1.Text = "显示全部"
-                Assert.Equal(all, Snapshot(ds))
-            Next
+            AssertEachComboFiltersItsOwnTable(ds, {Tuple.Create(f.ToolStripComboBox8, ds.FKD, "华北钢材", 2), Tuple.Create(f.ToolStripComboBox9, ds.FKD1, "现金", 1),
+                Tuple.Create(f.ToolStripComboBox5, ds.FKD2, "建行一般户", 1), Tuple.Create(f.ToolStripComboBox3, ds.FKD3, "张三", 2),
+                Tuple.Create(f.ToolStripLabel11, ds.FKD4, "财务部", 1), Tuple.Create(f.ToolStripComboBox2, ds.FKD5, "未审核", 1)})
             ' The field must equal the text: a name typed in part matches nothing.
             f.ToolStripComboBox8.Text = "华北"
             Assert.Empty(ds.FKD.Rows)

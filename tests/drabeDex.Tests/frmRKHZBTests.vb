@@ -38,17 +38,9 @@ Public Class frmRKHZBTests
         Using f As New frmRKHZB
             f.Show()
             Dim ds = f.DrabeDexDataSet10
-            Dim all = Snapshot(ds)
-            For Each combo In {Tuple.Create(f.ToolStripComboBox7, ds.RKD, "退货入库", 1), Tuple.Create(f.ToolStripComboBox8, ds.RKD2, "华北钢材", 2),
-                               Tuple.Create(f.ToolStripComboBox9, ds.RKD1, "二号仓", 1), Tuple.Create(f.ToolStripComboBox2, ds.RKD5, "已审核", 2),
-                               Tuple.Create(f.ToolStripComboBox3, ds.RKD3, "李四", 1), Tuple.Create(f.ToolStripLabel11, ds.RKD4, "采购部", 2)}
-                Dim expected = CType(all.Clone(), String())
-                expected(ds.Tables.IndexOf(combo.Item2)) = combo.Item3 & "=" & combo.Item4
-                combo.Item1.Text = combo.Item3
-                Assert.Equal(expected, Snapshot(ds))
-                combo.Item1.Text = "显示全部"
-                Assert.Equal(all, Snapshot(ds))
-            Next
+            AssertEachComboFiltersItsOwnTable(ds, {Tuple.Create(f.ToolStripComboBox7, ds.RKD, "退货入库", 1), Tuple.Create(f.ToolStripComboBox8, ds.RKD2, "华北钢材", 2),
+                Tuple.Create(f.ToolStripComboBox9, ds.RKD1, "二号仓", 1), Tuple.Create(f.ToolStripComboBox2, ds.RKD5, "已审核", 2),
+                Tuple.Create(f.ToolStripComboBox3, ds.RKD3, "李四", 1), Tuple.Create(f.ToolStripLabel11, ds.RKD4, "采购部", 2)})
             ' The field must equal the text: a type typed in part matches nothing.
             f.ToolStripComboBox7.Text = "采购"
             Assert.Empty(ds.RKD.Rows)
