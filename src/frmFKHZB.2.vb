@@ -92,13 +92,14 @@ Partial Public Class frmFKHZB
 
         ' These routines run after every fill, in the order GYSTB, FKFSTB, ZTTB, ZHTB, JBRTB,
         ' BMTB. Because of On Error Resume Next they run even when one of the fills above failed,
-        ' and an error inside one of them does not stop the next.
+        ' and an error inside one of them does not stop the next; the last error is then shown.
         GYSTB()
         FKFSTB()
         ZTTB()
         ZHTB()
         JBRTB()
         BMTB()
+        If Err.Number <> 0 Then MsgBox(Err.Description)
 
     End Sub
 

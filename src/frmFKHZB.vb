@@ -97,8 +97,8 @@ Partial Public Class frmFKHZB
         FKDTableAdapter1.Connection.Close()
 
         ' From here to the end of Load, any failing statement is skipped and execution continues
-        ' with the next one. A failed fill leaves its table as it was while the remaining fills
-        ' and TB calls still run.
+        ' with the next one. A failed fill leaves its table empty while the remaining fills
+        ' and TB calls still run; the last error is shown at the end.
         On Error Resume Next
         ' An exact match with the sentinel first item selects the unfiltered range query. Any
         ' other text, including an empty string or a partly typed name, is passed as the filter
@@ -156,6 +156,8 @@ Partial Public Class frmFKHZB
         ZHTB()
         JBRTB()
         BMTB()
+        ' The last error skipped above is shown, so a failed fill is not taken for the month's data.
+        If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
     'Load
 
@@ -256,15 +258,16 @@ Partial Public Class frmFKHZB
             Me.FKDTableAdapter.FillByGYSFL(Me.DrabeDexDataSet9.FKD, Me.ToolStripComboBox8.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKDTableAdapter.Connection.Close()
         End If
+        GYSTB()
     End Sub
 
     ''' <summary>
-    ''' Re-runs the six filtered fills with the current range and filters. Unlike Load and the date
-    ''' handler, it leaves DrabeDexDataSet4.FKD untouched and does not call the TB routines.
+    ''' Re-runs the six filtered fills with the current range and filters, then the TB routines. Unlike
+    ''' Load and the date handler, it leaves DrabeDexDataSet4.FKD untouched.
     ''' </summary>
     Private Sub ToolStripButton5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton5.Click
         ' Set before the first fill, so every fill in this routine is covered. One failing query
-        ' does not stop the others.
+        ' does not stop the others, and the last error is shown at the end.
         On Error Resume Next
         If ToolStripComboBox8.Text = "显示全部" Then
             Me.FKDTableAdapter.FillByGYS(Me.DrabeDexDataSet9.FKD, DateTimePicker1.Value, DateTimePicker2.Value)
@@ -308,6 +311,13 @@ Partial Public Class frmFKHZB
             Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         End If
+        GYSTB()
+        FKFSTB()
+        ZTTB()
+        ZHTB()
+        JBRTB()
+        BMTB()
+        If Err.Number <> 0 Then MsgBox(Err.Description)
 
     End Sub
     '显示数据
@@ -328,6 +338,7 @@ Partial Public Class frmFKHZB
             Me.FKD1TableAdapter.FillByFKFSFL(Me.DrabeDexDataSet9.FKD1, Me.ToolStripComboBox9.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD1TableAdapter.Connection.Close()
         End If
+        FKFSTB()
     End Sub
 
     Private Sub ToolStripComboBox5_Click(sender As System.Object, e As System.EventArgs)
@@ -345,6 +356,7 @@ Partial Public Class frmFKHZB
             Me.FKD2TableAdapter.FillByZHFL(Me.DrabeDexDataSet9.FKD2, Me.ToolStripComboBox5.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD2TableAdapter.Connection.Close()
         End If
+        ZHTB()
     End Sub
 
     Private Sub ToolStripComboBox2_Click(sender As System.Object, e As System.EventArgs)
@@ -364,6 +376,7 @@ Partial Public Class frmFKHZB
             Me.FKD5TableAdapter.FillBySTATUSFL(Me.DrabeDexDataSet9.FKD5, Me.ToolStripComboBox2.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD5TableAdapter.Connection.Close()
         End If
+        ZTTB()
     End Sub
 
     Private Sub ToolStripComboBox3_Click(sender As System.Object, e As System.EventArgs)
@@ -381,6 +394,7 @@ Partial Public Class frmFKHZB
             Me.FKD3TableAdapter.FillByJBRFL(Me.DrabeDexDataSet9.FKD3, Me.ToolStripComboBox3.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD3TableAdapter.Connection.Close()
         End If
+        JBRTB()
     End Sub
 
     Private Sub ToolStripLabel11_Click(sender As System.Object, e As System.EventArgs)
@@ -398,6 +412,7 @@ Partial Public Class frmFKHZB
             Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         End If
+        BMTB()
     End Sub
 
     Private Sub FKDDataGridView_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
@@ -510,7 +525,7 @@ Partial Public Class frmFKHZB
         FKDTableAdapter1.FillBySJJY(DrabeDexDataSet4.FKD, DateTimePicker1.Value, DateTimePicker2.Value)
         FKDTableAdapter1.Connection.Close()
         ' From here on, failures are skipped one statement at a time, so later tables and the TB
-        ' routines still refresh.
+        ' routines still refresh; the last error is shown at the end.
         On Error Resume Next
         ' The current combo texts are reused, so each grid keeps its filter while the date range
         ' changes.
@@ -563,6 +578,7 @@ Partial Public Class frmFKHZB
         ZHTB()
         JBRTB()
         BMTB()
+        If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
 
     ''' <summary>

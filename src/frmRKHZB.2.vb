@@ -60,6 +60,7 @@ Partial Public Class frmRKHZB
         Else
             Me.RKD3TableAdapter.FillByJBRFL(Me.DrabeDexDataSet10.RKD3, Me.ToolStripComboBox3.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
+        JBRTB()
     End Sub
 
     Private Sub ToolStripLabel11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -75,6 +76,7 @@ Partial Public Class frmRKHZB
         Else
             Me.RKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet10.RKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
+        BMTB()
     End Sub
 
     Private Sub RKDDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)

@@ -23,7 +23,7 @@ Partial Class frmRKHZB
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         components = New System.ComponentModel.Container
-        ' The datasets, adapters and pickers come first: setting a combo's Text below runs its handler, which fills a table.
+        ' The datasets, adapters and pickers come first, the combos' Text last: setting it runs the combo's handler.
         Me.DrabeDexDataSet10 = New drabeDex.drabeDexDataSet10
         Me.RKDTableAdapter = New drabeDex.drabeDexDataSet10TableAdapters.RKDTableAdapter
         Me.RKD1TableAdapter = New drabeDex.drabeDexDataSet10TableAdapters.RKD1TableAdapter
@@ -89,17 +89,11 @@ Partial Class frmRKHZB
         '
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripComboBox7, Me.ToolStripLabel2, Me.ToolStripComboBox8, Me.ToolStripLabel3, Me.ToolStripComboBox9, Me.ToolStripLabel4, Me.ToolStripComboBox2, Me.ToolStripLabel5, Me.ToolStripComboBox3, Me.ToolStripLabel6, Me.ToolStripLabel11, Me.ToolStripButton5, Me.ToolStripButton2})
         Me.ToolStripLabel1.Text = "类型"
-        Me.ToolStripComboBox7.Text = "显示全部"
         Me.ToolStripLabel2.Text = "供应商"
-        Me.ToolStripComboBox8.Text = "显示全部"
         Me.ToolStripLabel3.Text = "仓库"
-        Me.ToolStripComboBox9.Text = "显示全部"
         Me.ToolStripLabel4.Text = "状态"
-        Me.ToolStripComboBox2.Text = "显示全部"
         Me.ToolStripLabel5.Text = "经办人"
-        Me.ToolStripComboBox3.Text = "显示全部"
         Me.ToolStripLabel6.Text = "部门"
-        Me.ToolStripLabel11.Text = "显示全部"
         Me.ToolStripButton5.Text = "显示数据"
         Me.ToolStripButton2.Text = "关闭"
         '
@@ -234,6 +228,15 @@ Partial Class frmRKHZB
         Me.DataGridView5.ReadOnly = True
         Me.DataGridView5.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.DataGridView5.Height = 340
+        '
+        'The combos last: setting a combo's Text runs its handler, which fills its table and binds its chart.
+        '
+        Me.ToolStripComboBox7.Text = "显示全部"
+        Me.ToolStripComboBox8.Text = "显示全部"
+        Me.ToolStripComboBox9.Text = "显示全部"
+        Me.ToolStripComboBox2.Text = "显示全部"
+        Me.ToolStripComboBox3.Text = "显示全部"
+        Me.ToolStripLabel11.Text = "显示全部"
         '
         'frmRKHZB
         '

@@ -218,6 +218,7 @@ Partial Public Class frmRKHZB
         Else
             RKDTableAdapter.FillByLXFL(DrabeDexDataSet10.RKD, ToolStripComboBox7.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
+        CGTB()
 
     End Sub
 
@@ -227,7 +228,7 @@ Partial Public Class frmRKHZB
 
     ''' <summary>
     ''' This re-queries all six groupings with the current filters and date range, using the same
-    ''' branching as the load.
+    ''' branching as the load, and rebinds the charts.
     ''' </summary>
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If ToolStripComboBox7.Text = "显示全部" Then
@@ -260,6 +261,12 @@ Partial Public Class frmRKHZB
         Else
             RKD4TableAdapter.FillByBMFL(DrabeDexDataSet10.RKD4, ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
+        CGTB()
+        CKTB()
+        GYSTB()
+        ZTTB()
+        JBRTB()
+        BMTB()
     End Sub
 
     Private Sub ToolStripComboBox8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -275,6 +282,7 @@ Partial Public Class frmRKHZB
         Else
             RKD2TableAdapter.FillByGYSFL(DrabeDexDataSet10.RKD2, ToolStripComboBox8.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
+        GYSTB()
     End Sub
 
     Private Sub ToolStripComboBox9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -287,6 +295,7 @@ Partial Public Class frmRKHZB
         Else
             RKD1TableAdapter.FillByCKFL(DrabeDexDataSet10.RKD1, ToolStripComboBox9.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
+        CKTB()
     End Sub
 
     Private Sub ToolStripComboBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -299,6 +308,7 @@ Partial Public Class frmRKHZB
         Else
             RKD5TableAdapter.FillBySTATUSFL(DrabeDexDataSet10.RKD5, ToolStripComboBox2.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
+        ZTTB()
     End Sub
 
     Private Sub ToolStripComboBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -80,17 +80,19 @@ Module Db
 
     ''' <summary>
     ''' Sets each combo to a value, which leaves only that value's count in its own table and every other table
-    ''' as it was, then back to 显示全部, which shows every table as at first.
+    ''' as it was, then back to 显示全部, which shows every table as at first; each chart follows its table.
     ''' </summary>
-    Public Sub AssertEachComboFiltersItsOwnTable(ByVal dataSet As DataSet, ByVal combos As IEnumerable(Of Tuple(Of ToolStripComboBox, DataTable, String, Integer)))
+    Public Sub AssertEachComboFiltersItsOwnTable(ByVal dataSet As DataSet, ByVal combos As IEnumerable(Of Tuple(Of ToolStripComboBox, DataTable, String, Integer)), ByVal pages As IEnumerable(Of Tuple(Of DataGridView, System.Windows.Forms.DataVisualization.Charting.Chart, DataTable)))
         Dim all = Snapshot(dataSet)
         For Each combo In combos
             Dim expected = CType(all.Clone(), String())
             expected(dataSet.Tables.IndexOf(combo.Item2)) = combo.Item3 & "=" & combo.Item4
             combo.Item1.Text = combo.Item3
             Assert.Equal(expected, Snapshot(dataSet))
+            AssertPages(pages)
             combo.Item1.Text = "显示全部"
             Assert.Equal(all, Snapshot(dataSet))
+            AssertPages(pages)
         Next
     End Sub
 
@@ -118,6 +120,22 @@ Module Db
             Next
         Next
     End Sub
+
+    ''' <summary>Runs act, closing each message box that it shows; returns how many it showed.</summary>
+    Public Function MessagesShownBy(ByVal act As Action) As Integer
+        Dim shown = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                           shown += 1
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            act()
+        End Using
+        Return shown
+    End Function
 
     Private Function Descendants(ByVal control As Control) As IEnumerable(Of Control)
         Return control.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))

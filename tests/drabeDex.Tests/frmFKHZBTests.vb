@@ -41,7 +41,7 @@ Public Class frmFKHZBTests
             Dim ds = f.DrabeDexDataSet9
             AssertEachComboFiltersItsOwnTable(ds, {Tuple.Create(f.ToolStripComboBox8, ds.FKD, "华北钢材", 2), Tuple.Create(f.ToolStripComboBox9, ds.FKD1, "现金", 1),
                 Tuple.Create(f.ToolStripComboBox5, ds.FKD2, "建行一般户", 1), Tuple.Create(f.ToolStripComboBox3, ds.FKD3, "张三", 2),
-                Tuple.Create(f.ToolStripLabel11, ds.FKD4, "财务部", 1), Tuple.Create(f.ToolStripComboBox2, ds.FKD5, "未审核", 1)})
+                Tuple.Create(f.ToolStripLabel11, ds.FKD4, "财务部", 1), Tuple.Create(f.ToolStripComboBox2, ds.FKD5, "未审核", 1)}, Pages(f))
             ' The field must equal the text: a name typed in part matches nothing.
             f.ToolStripComboBox8.Text = "华北"
             Assert.Empty(ds.FKD.Rows)
@@ -68,6 +68,11 @@ Public Class frmFKHZBTests
             Assert.Equal(Sorted("张三=2,李四=3"), Counts(f.DrabeDexDataSet9.FKD3))
             Assert.Equal(Sorted("采购部=2,财务部=3"), Counts(f.DrabeDexDataSet9.FKD4))
             AssertPages(Pages(f))
+            ' A fill that fails is reported, and the other tables still follow the new date.
+            f.FKD3TableAdapter.Connection = New Npgsql.NpgsqlConnection(drabeDexTableAdapter.ConnectionString & ";Database=missing")
+            Assert.Equal(1, MessagesShownBy(Sub() f.DateTimePicker2.Value = Today))
+            Assert.Empty(f.DrabeDexDataSet9.FKD3.Rows)
+            Assert.Equal("东方电子=1", Counts(f.DrabeDexDataSet9.FKD))
         End Using
     End Sub
 
@@ -83,6 +88,7 @@ Public Class frmFKHZBTests
             Assert.Equal("转账=3", Counts(f.DrabeDexDataSet9.FKD1))
             Assert.Equal(Sorted("华北钢材=3,东方电子=2"), Counts(f.DrabeDexDataSet9.FKD))
             Assert.Equal(Sorted("已审核=3,未审核=2"), Counts(f.DrabeDexDataSet9.FKD5))
+            AssertPages(Pages(f))
         End Using
     End Sub
 

@@ -40,7 +40,7 @@ Public Class frmRKHZBTests
             Dim ds = f.DrabeDexDataSet10
             AssertEachComboFiltersItsOwnTable(ds, {Tuple.Create(f.ToolStripComboBox7, ds.RKD, "退货入库", 1), Tuple.Create(f.ToolStripComboBox8, ds.RKD2, "华北钢材", 2),
                 Tuple.Create(f.ToolStripComboBox9, ds.RKD1, "二号仓", 1), Tuple.Create(f.ToolStripComboBox2, ds.RKD5, "已审核", 2),
-                Tuple.Create(f.ToolStripComboBox3, ds.RKD3, "李四", 1), Tuple.Create(f.ToolStripLabel11, ds.RKD4, "采购部", 2)})
+                Tuple.Create(f.ToolStripComboBox3, ds.RKD3, "李四", 1), Tuple.Create(f.ToolStripLabel11, ds.RKD4, "采购部", 2)}, Pages(f))
             ' The field must equal the text: a type typed in part matches nothing.
             f.ToolStripComboBox7.Text = "采购"
             Assert.Empty(ds.RKD.Rows)
@@ -82,6 +82,7 @@ Public Class frmRKHZBTests
             Assert.Equal("张三=3", Counts(f.DrabeDexDataSet10.RKD3))
             Assert.Equal(Sorted("采购入库=3,退货入库=2"), Counts(f.DrabeDexDataSet10.RKD))
             Assert.Equal(Sorted("一号仓=3,二号仓=2"), Counts(f.DrabeDexDataSet10.RKD1))
+            AssertPages(Pages(f))
         End Using
     End Sub
 
