@@ -80,13 +80,12 @@ Partial Public Class frmFKHZB
             Me.FKD5TableAdapter.Connection.Close()
         End If
 
-        ' FKD4 is driven by ToolStripLabel11, which is a combo box, so its Text is the user's
-        ' selection.
-        If Me.ToolStripLabel11.Text = "显示全部" Then
+        ' FKD4 is driven by ToolStripComboBox11.
+        If Me.ToolStripComboBox11.Text = "显示全部" Then
             Me.FKD4TableAdapter.FillByBM(Me.DrabeDexDataSet9.FKD4, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
             Me.FKD4TableAdapter.Connection.Close()
         Else
-            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripLabel11.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripComboBox11.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
             Me.FKD4TableAdapter.Connection.Close()
         End If
 

@@ -45,7 +45,7 @@ Partial Class frmFKHZB
         Me.ToolStripLabel4 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripComboBox3 = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel
-        Me.ToolStripLabel11 = New System.Windows.Forms.ToolStripComboBox
+        Me.ToolStripComboBox11 = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripLabel6 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripComboBox2 = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton
@@ -87,7 +87,7 @@ Partial Class frmFKHZB
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripComboBox8, Me.ToolStripLabel2, Me.ToolStripComboBox9, Me.ToolStripLabel3, Me.ToolStripComboBox5, Me.ToolStripLabel4, Me.ToolStripComboBox3, Me.ToolStripLabel5, Me.ToolStripLabel11, Me.ToolStripLabel6, Me.ToolStripComboBox2, Me.ToolStripButton5, Me.ToolStripButton2})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripComboBox8, Me.ToolStripLabel2, Me.ToolStripComboBox9, Me.ToolStripLabel3, Me.ToolStripComboBox5, Me.ToolStripLabel4, Me.ToolStripComboBox3, Me.ToolStripLabel5, Me.ToolStripComboBox11, Me.ToolStripLabel6, Me.ToolStripComboBox2, Me.ToolStripButton5, Me.ToolStripButton2})
         Me.ToolStripLabel1.Text = "供应商"
         Me.ToolStripLabel2.Text = "付款方式"
         Me.ToolStripLabel3.Text = "账户"
@@ -235,7 +235,7 @@ Partial Class frmFKHZB
         Me.ToolStripComboBox9.Text = "显示全部"
         Me.ToolStripComboBox5.Text = "显示全部"
         Me.ToolStripComboBox3.Text = "显示全部"
-        Me.ToolStripLabel11.Text = "显示全部"
+        Me.ToolStripComboBox11.Text = "显示全部"
         Me.ToolStripComboBox2.Text = "显示全部"
         '
         'frmFKHZB

@@ -48,10 +48,9 @@ Partial Public Class frmFKHZB
     ''' </summary>
     Friend WithEvents ToolStripComboBox3 As System.Windows.Forms.ToolStripComboBox
     ''' <summary>
-    ''' Despite its label-style name this is a ToolStripComboBox. It is the BM filter for FKD4 and
-    ''' is populated by BM.
+    ''' Department filter for FKD4, populated by BM.
     ''' </summary>
-    Friend WithEvents ToolStripLabel11 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBox11 As System.Windows.Forms.ToolStripComboBox
 
     ''' <summary>
     ''' Builds the initial screen in a fixed order: unfiltered fills, default date range, filter
@@ -140,12 +139,12 @@ Partial Public Class frmFKHZB
             Me.FKD5TableAdapter.FillBySTATUSFL(Me.DrabeDexDataSet9.FKD5, Me.ToolStripComboBox2.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD5TableAdapter.Connection.Close()
         End If
-        ' The BM filter reads ToolStripLabel11, which is the department combo despite its name.
-        If ToolStripLabel11.Text = "显示全部" Then
+        ' The BM filter reads ToolStripComboBox11, the department combo.
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.FKD4TableAdapter.FillByBM(Me.DrabeDexDataSet9.FKD4, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         Else
-            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         End If
         ' After all six tables are refilled, the TB routines run in this order.
@@ -223,17 +222,17 @@ Partial Public Class frmFKHZB
     End Sub
 
     ''' <summary>
-    ''' Rebuilds the department list on ToolStripLabel11 from ShowBM, following the same
+    ''' Rebuilds the department list on ToolStripComboBox11 from ShowBM, following the same
     ''' sentinel-first pattern.
     ''' </summary>
     Sub BM()
-        ToolStripLabel11.Items.Clear()
-        ToolStripLabel11.Items.Add("显示全部")
+        ToolStripComboBox11.Items.Clear()
+        ToolStripComboBox11.Items.Add("显示全部")
         Dim data As New eCommDBCall
         Dim col As Collection = data.ShowBM
         Dim _section As BM
         For Each _section In col
-            Me.ToolStripLabel11.Items.Add(_section.MC)
+            Me.ToolStripComboBox11.Items.Add(_section.MC)
         Next
     End Sub
 
@@ -304,11 +303,11 @@ Partial Public Class frmFKHZB
             Me.FKD5TableAdapter.FillBySTATUSFL(Me.DrabeDexDataSet9.FKD5, Me.ToolStripComboBox2.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD5TableAdapter.Connection.Close()
         End If
-        If ToolStripLabel11.Text = "显示全部" Then
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.FKD4TableAdapter.FillByBM(Me.DrabeDexDataSet9.FKD4, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         Else
-            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         End If
         GYSTB()
@@ -397,19 +396,19 @@ Partial Public Class frmFKHZB
         JBRTB()
     End Sub
 
-    Private Sub ToolStripLabel11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox11_Click(sender As System.Object, e As System.EventArgs)
 
     End Sub
 
     ''' <summary>
     ''' Refreshes only FKD4 when the department combo's text changes.
     ''' </summary>
-    Private Sub ToolStripLabel11_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripLabel11.TextChanged
-        If ToolStripLabel11.Text = "显示全部" Then
+    Private Sub ToolStripComboBox11_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox11.TextChanged
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.FKD4TableAdapter.FillByBM(Me.DrabeDexDataSet9.FKD4, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         Else
-            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         End If
         BMTB()
@@ -564,11 +563,11 @@ Partial Public Class frmFKHZB
             Me.FKD5TableAdapter.FillBySTATUSFL(Me.DrabeDexDataSet9.FKD5, Me.ToolStripComboBox2.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD5TableAdapter.Connection.Close()
         End If
-        If ToolStripLabel11.Text = "显示全部" Then
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.FKD4TableAdapter.FillByBM(Me.DrabeDexDataSet9.FKD4, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         Else
-            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            Me.FKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet9.FKD4, Me.ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
             FKD4TableAdapter.Connection.Close()
         End If
         ' Called in the same order as in Load, after every table reflects the new start date.

@@ -20,10 +20,9 @@ Partial Public Class frmRKHZB
     Friend WithEvents ToolStripComboBox2 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripComboBox3 As System.Windows.Forms.ToolStripComboBox
     ''' <summary>
-    ''' Declared as a ToolStripComboBox despite its name; its Text is the department filter read in
-    ''' the handlers below.
+    ''' Its Text is the department filter read in the handlers below.
     ''' </summary>
-    Friend WithEvents ToolStripLabel11 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBox11 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
@@ -63,18 +62,18 @@ Partial Public Class frmRKHZB
         JBRTB()
     End Sub
 
-    Private Sub ToolStripLabel11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripComboBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
     '部门分类汇总
-    Private Sub ToolStripLabel11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel11.TextChanged
+    Private Sub ToolStripComboBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox11.TextChanged
         ' Same rule as the handler filter: only the literal "显示全部" skips filtering, and only RKD4
         ' is reloaded.
-        If ToolStripLabel11.Text = "显示全部" Then
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.RKD4TableAdapter.FillByBM(Me.DrabeDexDataSet10.RKD4, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
-            Me.RKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet10.RKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            Me.RKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet10.RKD4, Me.ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
         BMTB()
     End Sub
@@ -194,10 +193,10 @@ Partial Public Class frmRKHZB
         Else
             Me.RKD3TableAdapter.FillByJBRFL(Me.DrabeDexDataSet10.RKD3, Me.ToolStripComboBox3.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
-        If ToolStripLabel11.Text = "显示全部" Then
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.RKD4TableAdapter.FillByBM(Me.DrabeDexDataSet10.RKD4, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
-            Me.RKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet10.RKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            Me.RKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet10.RKD4, Me.ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
         '加载计数
         CGTB()
@@ -251,10 +250,10 @@ Partial Public Class frmRKHZB
         Else
             Me.RKD3TableAdapter.FillByJBRFL(Me.DrabeDexDataSet10.RKD3, Me.ToolStripComboBox3.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
-        If ToolStripLabel11.Text = "显示全部" Then
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.RKD4TableAdapter.FillByBM(Me.DrabeDexDataSet10.RKD4, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
-            Me.RKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet10.RKD4, Me.ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            Me.RKD4TableAdapter.FillByBMFL(Me.DrabeDexDataSet10.RKD4, Me.ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
         ' The count calls stay after the fills, as in the first date handler.
         CGTB()

@@ -47,7 +47,7 @@ Partial Class frmRKHZB
         Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripComboBox3 = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripLabel6 = New System.Windows.Forms.ToolStripLabel
-        Me.ToolStripLabel11 = New System.Windows.Forms.ToolStripComboBox
+        Me.ToolStripComboBox11 = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
         Me.TabControl1 = New System.Windows.Forms.TabControl
@@ -87,7 +87,7 @@ Partial Class frmRKHZB
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripComboBox7, Me.ToolStripLabel2, Me.ToolStripComboBox8, Me.ToolStripLabel3, Me.ToolStripComboBox9, Me.ToolStripLabel4, Me.ToolStripComboBox2, Me.ToolStripLabel5, Me.ToolStripComboBox3, Me.ToolStripLabel6, Me.ToolStripLabel11, Me.ToolStripButton5, Me.ToolStripButton2})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripComboBox7, Me.ToolStripLabel2, Me.ToolStripComboBox8, Me.ToolStripLabel3, Me.ToolStripComboBox9, Me.ToolStripLabel4, Me.ToolStripComboBox2, Me.ToolStripLabel5, Me.ToolStripComboBox3, Me.ToolStripLabel6, Me.ToolStripComboBox11, Me.ToolStripButton5, Me.ToolStripButton2})
         Me.ToolStripLabel1.Text = "类型"
         Me.ToolStripLabel2.Text = "供应商"
         Me.ToolStripLabel3.Text = "仓库"
@@ -236,7 +236,7 @@ Partial Class frmRKHZB
         Me.ToolStripComboBox9.Text = "显示全部"
         Me.ToolStripComboBox2.Text = "显示全部"
         Me.ToolStripComboBox3.Text = "显示全部"
-        Me.ToolStripLabel11.Text = "显示全部"
+        Me.ToolStripComboBox11.Text = "显示全部"
         '
         'frmRKHZB
         '

@@ -126,10 +126,10 @@ Partial Public Class frmRKHZB
         Else
             RKD3TableAdapter.FillByJBRFL(DrabeDexDataSet10.RKD3, ToolStripComboBox3.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
-        If ToolStripLabel11.Text = "显示全部" Then
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.RKD4TableAdapter.FillByBM(Me.DrabeDexDataSet10.RKD4, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
-            RKD4TableAdapter.FillByBMFL(DrabeDexDataSet10.RKD4, ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            RKD4TableAdapter.FillByBMFL(DrabeDexDataSet10.RKD4, ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
         ' The charts are bound only after all six tables hold date-ranged data, so the first
         ' drawing reflects the range.
@@ -189,10 +189,10 @@ Partial Public Class frmRKHZB
         Next
     End Sub
     Public Sub BM()
-        ' ToolStripLabel11 holds the department list even though its name says label; the load and
-        ' refresh code read its Text as the department filter.
-        ToolStripLabel11.Items.Clear()
-        ToolStripLabel11.Items.Add("显示全部")
+        ' ToolStripComboBox11 holds the department list; the load and refresh code read its Text as the
+        ' department filter.
+        ToolStripComboBox11.Items.Clear()
+        ToolStripComboBox11.Items.Add("显示全部")
         Dim aCommDBCall As New eCommDBCall
         Dim col As Collection
 
@@ -200,7 +200,7 @@ Partial Public Class frmRKHZB
 
         Dim bm1 As BM
         For Each bm1 In col
-            ToolStripLabel11.Items.Add(bm1.MC)
+            ToolStripComboBox11.Items.Add(bm1.MC)
         Next
     End Sub
     Private Sub ToolStripComboBox7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -256,10 +256,10 @@ Partial Public Class frmRKHZB
         Else
             RKD3TableAdapter.FillByJBRFL(DrabeDexDataSet10.RKD3, ToolStripComboBox3.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
-        If ToolStripLabel11.Text = "显示全部" Then
+        If ToolStripComboBox11.Text = "显示全部" Then
             Me.RKD4TableAdapter.FillByBM(Me.DrabeDexDataSet10.RKD4, DateTimePicker1.Value, DateTimePicker2.Value)
         Else
-            RKD4TableAdapter.FillByBMFL(DrabeDexDataSet10.RKD4, ToolStripLabel11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
+            RKD4TableAdapter.FillByBMFL(DrabeDexDataSet10.RKD4, ToolStripComboBox11.Text, DateTimePicker1.Value, DateTimePicker2.Value)
         End If
         CGTB()
         CKTB()

@@ -29,7 +29,7 @@ Public Class frmFKHZBTests
             Assert.Equal("显示全部,现金,转账", Items(f.ToolStripComboBox9))
             Assert.Equal("显示全部,工行基本户,建行一般户", Items(f.ToolStripComboBox5))
             Assert.Equal("显示全部,张三,李四", Items(f.ToolStripComboBox3))
-            Assert.Equal("显示全部,采购部,财务部", Items(f.ToolStripLabel11))
+            Assert.Equal("显示全部,采购部,财务部", Items(f.ToolStripComboBox11))
         End Using
     End Sub
 
@@ -41,7 +41,7 @@ Public Class frmFKHZBTests
             Dim ds = f.DrabeDexDataSet9
             AssertEachComboFiltersItsOwnTable(ds, {Tuple.Create(f.ToolStripComboBox8, ds.FKD, "华北钢材", 2), Tuple.Create(f.ToolStripComboBox9, ds.FKD1, "现金", 1),
                 Tuple.Create(f.ToolStripComboBox5, ds.FKD2, "建行一般户", 1), Tuple.Create(f.ToolStripComboBox3, ds.FKD3, "张三", 2),
-                Tuple.Create(f.ToolStripLabel11, ds.FKD4, "财务部", 1), Tuple.Create(f.ToolStripComboBox2, ds.FKD5, "未审核", 1)}, Pages(f))
+                Tuple.Create(f.ToolStripComboBox11, ds.FKD4, "财务部", 1), Tuple.Create(f.ToolStripComboBox2, ds.FKD5, "未审核", 1)}, Pages(f))
             ' The field must equal the text: a name typed in part matches nothing.
             f.ToolStripComboBox8.Text = "华北"
             Assert.Empty(ds.FKD.Rows)

@@ -28,7 +28,7 @@ Public Class frmRKHZBTests
             Assert.Equal("显示全部,华北钢材,东方电子,南方五金", Items(f.ToolStripComboBox8))
             Assert.Equal("显示全部,一号仓,二号仓", Items(f.ToolStripComboBox9))
             Assert.Equal("显示全部,张三,李四", Items(f.ToolStripComboBox3))
-            Assert.Equal("显示全部,采购部,财务部", Items(f.ToolStripLabel11))
+            Assert.Equal("显示全部,采购部,财务部", Items(f.ToolStripComboBox11))
         End Using
     End Sub
 
@@ -40,7 +40,7 @@ Public Class frmRKHZBTests
             Dim ds = f.DrabeDexDataSet10
             AssertEachComboFiltersItsOwnTable(ds, {Tuple.Create(f.ToolStripComboBox7, ds.RKD, "退货入库", 1), Tuple.Create(f.ToolStripComboBox8, ds.RKD2, "华北钢材", 2),
                 Tuple.Create(f.ToolStripComboBox9, ds.RKD1, "二号仓", 1), Tuple.Create(f.ToolStripComboBox2, ds.RKD5, "已审核", 2),
-                Tuple.Create(f.ToolStripComboBox3, ds.RKD3, "李四", 1), Tuple.Create(f.ToolStripLabel11, ds.RKD4, "采购部", 2)}, Pages(f))
+                Tuple.Create(f.ToolStripComboBox3, ds.RKD3, "李四", 1), Tuple.Create(f.ToolStripComboBox11, ds.RKD4, "采购部", 2)}, Pages(f))
             ' The field must equal the text: a type typed in part matches nothing.
             f.ToolStripComboBox7.Text = "采购"
             Assert.Empty(ds.RKD.Rows)
