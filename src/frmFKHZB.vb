@@ -168,11 +168,11 @@ Partial Public Class frmFKHZB
         Dim data As New eCommDBCall
         ' If the collection is empty, the combo holds only the sentinel.
         Dim col As Collection = data.ShowZFFS
-        Dim _section As ZFFS
+        Dim zffs1 As ZFFS
         ' The loop variable is typed ZFFS. An element of another type in the collection would fail
         ' the cast and raise, since this routine has no error handler.
-        For Each _section In col
-            Me.ToolStripComboBox9.Items.Add(_section.MC)
+        For Each zffs1 In col
+            Me.ToolStripComboBox9.Items.Add(zffs1.MC)
         Next
     End Sub
 
@@ -185,9 +185,9 @@ Partial Public Class frmFKHZB
         ToolStripComboBox5.Items.Add("显示全部")
         Dim data As New eCommDBCall
         Dim col As Collection = data.ShowZHXX
-        Dim _section As ZHXX
-        For Each _section In col
-            Me.ToolStripComboBox5.Items.Add(_section.MC)
+        Dim zhxx1 As ZHXX
+        For Each zhxx1 In col
+            Me.ToolStripComboBox5.Items.Add(zhxx1.MC)
         Next
     End Sub
 
@@ -200,9 +200,9 @@ Partial Public Class frmFKHZB
         ToolStripComboBox8.Items.Add("显示全部")
         Dim data As New eCommDBCall
         Dim col As Collection = data.ShowGYS
-        Dim _section As GYS
-        For Each _section In col
-            Me.ToolStripComboBox8.Items.Add(_section.MC)
+        Dim gys1 As GYS
+        For Each gys1 In col
+            Me.ToolStripComboBox8.Items.Add(gys1.MC)
         Next
     End Sub
 
@@ -215,9 +215,9 @@ Partial Public Class frmFKHZB
         ToolStripComboBox3.Items.Add("显示全部")
         Dim data As New eCommDBCall
         Dim col As Collection = data.ShowEmployee
-        Dim _section As Employee
-        For Each _section In col
-            Me.ToolStripComboBox3.Items.Add(_section.EmployeeName)
+        Dim j1 As Employee
+        For Each j1 In col
+            Me.ToolStripComboBox3.Items.Add(j1.EmployeeName)
         Next
     End Sub
 
@@ -230,9 +230,9 @@ Partial Public Class frmFKHZB
         ToolStripComboBox11.Items.Add("显示全部")
         Dim data As New eCommDBCall
         Dim col As Collection = data.ShowBM
-        Dim _section As BM
-        For Each _section In col
-            Me.ToolStripComboBox11.Items.Add(_section.MC)
+        Dim bm1 As BM
+        For Each bm1 In col
+            Me.ToolStripComboBox11.Items.Add(bm1.MC)
         Next
     End Sub
 

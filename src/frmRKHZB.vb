@@ -168,9 +168,9 @@ Partial Public Class frmRKHZB
 
         col = aCommDBCall.ShowGYS
 
-        Dim ck1 As GYS
-        For Each ck1 In col
-            ToolStripComboBox8.Items.Add(ck1.MC)
+        Dim g1 As GYS
+        For Each g1 In col
+            ToolStripComboBox8.Items.Add(g1.MC)
         Next
     End Sub
     Public Sub JBR()
